@@ -144,7 +144,7 @@ Public Class Principal
         If BanVN = 1 Then
             For tecont = 1 To 440
                 coo19 = 3 + (contnm - 1) * 3
-                TodaData(tecont, coo19) = ESPIOVAL(tecont)
+                TodaData(tecont, coo19) = Esparr(tecont)
                 TodaData(tecont, coo19 + 1) = Absor(tecont)
                 TodaData(tecont, coo19 + 2) = Trans(tecont)
             Next
