@@ -277,9 +277,9 @@ Public Class Principal
         If ZoomL = 1 Then
 
             If RadioButton1.Checked Then
-                ' Same scale as the plot but doubled: y = 230 reads 0.00 and y = 30 reads 1.00 at
-                ' zoom 1.
-                absX = ((230 - cooY) / 200)
+                ' Same scale as the plot but doubled: y = 230 reads 0.00 and y = 30 reads 2.00 at
+                ' zoom 1, matching the axis labels.
+                absX = ((230 - cooY) / 100)
                 Label17.Text = absX.ToString("N2")
             Else
                 absX = ((230 - cooY) / 2)
@@ -290,7 +290,7 @@ Public Class Principal
         If ZoomL = 2 Then
 
             If RadioButton1.Checked Then
-                absX = ((230 - cooY) / 400)
+                absX = ((230 - cooY) / 200)
                 Label17.Text = absX.ToString("N2")
             Else
                 ' y = 30 reads 100 % and y = 230 reads 50 %, matching the zoom 2 axis labels.
@@ -302,7 +302,7 @@ Public Class Principal
         If ZoomL = 3 Then
 
             If RadioButton1.Checked Then
-                absX = ((230 - cooY) / 800)
+                absX = ((230 - cooY) / 400)
                 Label17.Text = absX.ToString("N2")
             Else
                 ' y = 30 reads 100 % and y = 230 reads 75 %, matching the zoom 3 axis labels.
