@@ -187,8 +187,8 @@ Public Class Principal
                 If cooY > 124 Then cooY = 124
                 If cooY < 0 Then cooY = 0
                 ' Labels arrive in tenths of a nanometre. Example: 4000 (400.0 nm) gives (4000 -
-                ' 3900) / 7.777 = 12.9, rounded to column 13.
-                COORX = CInt((Etiarr(tecont) - 3900) / 7.777)
+                ' 3920) / 7.777 = 10.3, rounded to column 10, as the grid line of CoorConv(400).
+                COORX = CInt((Etiarr(tecont) - 3920) / 7.777)
                 Dim cooXact As Integer = COORX
                 Dim cooYact As Integer = cooY
                 ' The first point of each curve only sets the start of the first segment.

@@ -61,6 +61,8 @@ Public Class InstrumentTests
         ' A = 0.30 lies on bitmap row 114 - 50 * 0.30 = 99 at zoom 1.
         AssertPlotted(Color.Black, main, 150, 99)
         AssertPlotted(Color.White, main, 150, 80)
+        ' The first label, 392.0 nm, lies on column 0, where the grid and the cursor put 392 nm.
+        AssertPlotted(Color.Black, main, 1, 99)
     End Sub
 
     <Fact>
