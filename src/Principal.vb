@@ -61,7 +61,7 @@ Public Class Principal
             If Not (SerialPort1.IsOpen = True) Then
                 Try
                     SerialPort1.Open()
-                Catch ex As System.IO.IOException
+                Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
                     nuco += 1
                     BanError = 1
                 End Try
