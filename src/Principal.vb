@@ -210,13 +210,14 @@ Public Class Principal
             MsgBox("INSTRUMENT NOT CONNECTED!")
             Exit Sub
         End If
-        ' The counter is raised before the limit check. An eighth scan is refused and the counter
-        ' is set back to 7, so the stored plots stay intact.
+        ' The counter is raised before the limit check. An eighth scan is refused, the counter is
+        ' set back to 7 and BanVN cleared, so no later redraw stores over the kept plots.
         contnm += 1
         BanVN = 1
         If contnm > 7 Then
             MsgBox("Max number of plots reached, SAVE DATA and CLEAN to continue measurements")
             contnm = 7
+            BanVN = 0
             Exit Sub
         End If
         Button2.BackColor = Color.Red
