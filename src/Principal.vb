@@ -199,7 +199,9 @@ Public Class Principal
                 cootres = cooYact
                 modope = False
             Next
+            lineP.Dispose()
         Next
+        grap.Dispose()
         PictureBox3.Image = PlotEsp
 
     End Sub
@@ -457,8 +459,13 @@ Public Class Principal
             ' axis labels.
             g.DrawImage(BM0, New Rectangle(0, 0, Me.Width, Me.Height), New Rectangle(10, 150, Me.Width, Me.Height), GraphicsUnit.Pixel)
         End Using
-        If SaveFileDialog3.ShowDialog() <> DialogResult.OK Then Exit Sub
+        BM0.Dispose()
+        If SaveFileDialog3.ShowDialog() <> DialogResult.OK Then
+            bm.Dispose()
+            Exit Sub
+        End If
         bm.Save(SaveFileDialog3.FileName, Imaging.ImageFormat.Png)
+        bm.Dispose()
         MessageBox.Show("Plot image captured successfully!")
     End Sub
 
