@@ -27,7 +27,7 @@ Public Class Principal
     Dim ZoomL As Byte = 1
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Principal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         PictureBox3.SizeMode = PictureBoxSizeMode.Zoom
         IniPlotArea()
@@ -549,11 +549,11 @@ Public Class Principal
         GrafTodo()
     End Sub
 
-    Private Sub PictureBox1_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox3.MouseEnter
+    Private Sub PictureBox3_MouseEnter(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox3.MouseEnter
         PictureBox3.Cursor = Cursors.Cross
     End Sub
     '**** CAMBIA I CURSORI SUL PICTUREBOX A NORMALE ******
-    Private Sub PictureBox1_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox3.MouseLeave
+    Private Sub PictureBox3_MouseLeave(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox3.MouseLeave
         PictureBox3.Cursor = Cursors.Default
     End Sub
     Private Sub MenuStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
