@@ -136,7 +136,7 @@ Public Class Principal
         For tecont = 1 To 440
             ' Example: sample 500 against baseline 1000 gives 50 %T and an absorbance of 0.301.
             Trans(tecont) = (100 * Esparr(tecont)) / ESPIOVAL(tecont)
-            Absor(tecont) = 1.0 * (-Math.Log10(Esparr(tecont) / ESPIOVAL(tecont)))
+            Absor(tecont) = -Math.Log10(Esparr(tecont) / ESPIOVAL(tecont))
             If Absor(tecont) > Absmax Then Absmax = Absor(tecont)
         Next
         ' New results are stored only during a scan, in slot contnm. Redraws from zoom or data
@@ -189,14 +189,12 @@ Public Class Principal
                 ' Labels arrive in tenths of a nanometre. Example: 4000 (400.0 nm) gives (4000 -
                 ' 3920) / 7.777 = 10.3, rounded to column 10, as the grid line of CoorConv(400).
                 COORX = CInt((Etiarr(tecont) - 3920) / 7.777)
-                Dim cooXact As Integer = COORX
-                Dim cooYact As Integer = cooY
                 ' The first point of each curve only sets the start of the first segment.
                 If modope = False Then
-                    grap.DrawLine(lineP, cordos, cootres, cooXact, cooYact)
+                    grap.DrawLine(lineP, cordos, cootres, COORX, cooY)
                 End If
-                cordos = cooXact
-                cootres = cooYact
+                cordos = COORX
+                cootres = cooY
                 modope = False
             Next
             lineP.Dispose()
