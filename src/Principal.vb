@@ -125,7 +125,7 @@ Public Class Principal
 
     Private Sub GrafTodo()
 
-        Dim cooY, COORX, cordos, cootres, vcontnm, coo19 As Integer
+        Dim cooY, COORX, prevX, prevY, vcontnm, sampleCol As Integer
         Dim Absmax As Single
         Dim tecont As Integer
         For tecont = 1 To 440
@@ -143,18 +143,18 @@ Public Class Principal
         ' type changes replot the stored columns unchanged.
         If BanVN = 1 Then
             For tecont = 1 To 440
-                coo19 = 3 + (contnm - 1) * 3
-                TodaData(tecont, coo19) = Esparr(tecont)
-                TodaData(tecont, coo19 + 1) = Absor(tecont)
-                TodaData(tecont, coo19 + 2) = Trans(tecont)
+                sampleCol = 3 + (contnm - 1) * 3
+                TodaData(tecont, sampleCol) = Esparr(tecont)
+                TodaData(tecont, sampleCol + 1) = Absor(tecont)
+                TodaData(tecont, sampleCol + 2) = Trans(tecont)
             Next
         End If
         Dim grap As Graphics = Graphics.FromImage(PlotEsp)
         grap.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         For vcontnm = 1 To contnm
-            cordos = 0
-            cootres = 0
-            Dim modope As Boolean = True
+            prevX = 0
+            prevY = 0
+            Dim firstPoint As Boolean = True
             Dim LinColor As Color = Color.Black
             If vcontnm = 1 Then LinColor = Color.Black
             If vcontnm = 2 Then LinColor = Color.Red
@@ -165,22 +165,22 @@ Public Class Principal
             If vcontnm = 7 Then LinColor = Color.Magenta
             Dim lineP As Pen = New Pen(LinColor, 2)
             For tecont = 1 To 440
-                coo19 = 3 + (vcontnm - 1) * 3
+                sampleCol = 3 + (vcontnm - 1) * 3
                 If RadioButton1.Checked = True Then
                     ' Absorbance maps to bitmap rows as 114 - k*A, with k = 50, 100 or 200 for
                     ' zoom 1 to 3, so the top label (2.0, 1.0 or 0.5) lands on row 14 and A = 0 on
                     ' row 114. Example at zoom 1: A = 0.8 gives row 74.
-                    If ZoomL = 1 Then cooY = 124 - (10 + 50 * TodaData(tecont, coo19 + 1))
-                    If ZoomL = 2 Then cooY = 124 - (10 + 100 * TodaData(tecont, coo19 + 1))
-                    If ZoomL = 3 Then cooY = 124 - (10 + 200 * TodaData(tecont, coo19 + 1))
+                    If ZoomL = 1 Then cooY = 124 - (10 + 50 * TodaData(tecont, sampleCol + 1))
+                    If ZoomL = 2 Then cooY = 124 - (10 + 100 * TodaData(tecont, sampleCol + 1))
+                    If ZoomL = 3 Then cooY = 124 - (10 + 200 * TodaData(tecont, sampleCol + 1))
                 End If
                 If RadioButton2.Checked = True Then
                     ' Transmittance uses 114 - T, 214 - 2T and 414 - 4T, so 100 % is row 14 at
                     ' every zoom and the bottom row 114 is 0 %, 50 % or 75 %, matching the labels
                     ' set in ModZoom.
-                    If ZoomL = 1 Then cooY = 114 - (1 * TodaData(tecont, coo19 + 2))
-                    If ZoomL = 2 Then cooY = 214 - (2 * TodaData(tecont, coo19 + 2))
-                    If ZoomL = 3 Then cooY = 414 - (4 * TodaData(tecont, coo19 + 2))
+                    If ZoomL = 1 Then cooY = 114 - (1 * TodaData(tecont, sampleCol + 2))
+                    If ZoomL = 2 Then cooY = 214 - (2 * TodaData(tecont, sampleCol + 2))
+                    If ZoomL = 3 Then cooY = 414 - (4 * TodaData(tecont, sampleCol + 2))
                 End If
                 ' Values beyond the current zoom are pinned to the bitmap edge instead of being
                 ' drawn off the plot.
@@ -190,12 +190,12 @@ Public Class Principal
                 ' 3920) / 7.777 = 10.3, rounded to column 10, as the grid line of CoorConv(400).
                 COORX = CInt((Etiarr(tecont) - 3920) / 7.777)
                 ' The first point of each curve only sets the start of the first segment.
-                If modope = False Then
-                    grap.DrawLine(lineP, cordos, cootres, COORX, cooY)
+                If firstPoint = False Then
+                    grap.DrawLine(lineP, prevX, prevY, COORX, cooY)
                 End If
-                cordos = COORX
-                cootres = cooY
-                modope = False
+                prevX = COORX
+                prevY = cooY
+                firstPoint = False
             Next
             lineP.Dispose()
         Next
@@ -385,7 +385,7 @@ Public Class Principal
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim cadena As String = ""
-        Dim coo19 As Integer
+        Dim sampleCol As Integer
         cadena = cadena & "Wavelength,"
         If CheckBox1.Checked Then
             cadena = cadena & "Reference,"
@@ -426,17 +426,17 @@ Public Class Principal
                 cadena = cadena & TodaData(tecont, 2).ToString & ","
             End If
             For vcontnm = 1 To contnm
-                coo19 = 3 + (vcontnm - 1) * 3
+                sampleCol = 3 + (vcontnm - 1) * 3
 
                 If CheckBox2.Checked Then
-                    cadena = cadena & TodaData(tecont, coo19).ToString("N2") & ","
+                    cadena = cadena & TodaData(tecont, sampleCol).ToString("N2") & ","
                 End If
 
                 If CheckBox3.Checked Then
-                    cadena = cadena & TodaData(tecont, coo19 + 1).ToString("N2") & ","
+                    cadena = cadena & TodaData(tecont, sampleCol + 1).ToString("N2") & ","
                 End If
                 If CheckBox4.Checked Then
-                    cadena = cadena & TodaData(tecont, coo19 + 2).ToString("N2") & ","
+                    cadena = cadena & TodaData(tecont, sampleCol + 2).ToString("N2") & ","
                 End If
 
             Next
