@@ -358,10 +358,7 @@ Public Class Principal
 
     Private Function CoorConv(ByVal vwl As Integer)
 
-        Dim COORX As Short
-        COORX = CShort((vwl - 392) / 0.777)
-
-        Return COORX
+        Return CShort((vwl - 392) / 0.777)
 
     End Function
 
