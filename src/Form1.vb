@@ -3,10 +3,9 @@ Public Class Form1
         ' The reference spectrum Io is read as SCAN reads a sample: the first line after ESPCAL is
         ' discarded, then 440 "label,value" lines.
         If Not (Principal.SerialPort1.IsOpen = True) Then Principal.SerialPort1.Open()
-        Dim dato1 As String = Principal.SerialPort1.ReadExisting
-        dato1 = ""
+        Principal.SerialPort1.ReadExisting()
         Principal.SerialPort1.WriteLine("ESPCAL")
-        dato1 = Principal.SerialPort1.ReadLine()
+        Principal.SerialPort1.ReadLine()
         For tecont = 1 To 440
             Dim cadenas() As String = Principal.SerialPort1.ReadLine().Split(","c)
             If cadenas.Length >= 2 Then
